@@ -1,0 +1,62 @@
+Partial Class frmCalculator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Numeric3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtOutput3 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOutput2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOutput1 As System.Windows.Forms.TextBox
+    Friend WithEvents Numeric1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numeric2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numeric4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numeric5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Numeric6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents btnUnitCoversion As System.Windows.Forms.Button
+    Friend WithEvents btnPayments As System.Windows.Forms.Button
+    Friend WithEvents btnInjector As System.Windows.Forms.Button
+    Friend WithEvents btnFlowCFM As System.Windows.Forms.Button
+    Friend WithEvents btnPowerfromMPH As System.Windows.Forms.Button
+    Friend WithEvents btnET As System.Windows.Forms.Button
+    Friend WithEvents btnRPM As System.Windows.Forms.Button
+    Friend WithEvents btnHeadFlow As System.Windows.Forms.Button
+    Friend WithEvents btnHorsepower As System.Windows.Forms.Button
+    Friend WithEvents btnMPH As System.Windows.Forms.Button
+    Friend WithEvents btnGearing As System.Windows.Forms.Button
+    Friend WithEvents btnCompressionRatio As System.Windows.Forms.Button
+    Friend WithEvents btnPistonSpeed As System.Windows.Forms.Button
+    Friend WithEvents btnCompressionHeight As System.Windows.Forms.Button
+    Friend WithEvents btnDisplacement As System.Windows.Forms.Button
+    Friend WithEvents btnCalibration As System.Windows.Forms.Button
+    Friend WithEvents btnExit As System.Windows.Forms.Button
+    Friend WithEvents btnLoad As System.Windows.Forms.Button
+    Friend WithEvents btnHelp As System.Windows.Forms.Button
+    Friend WithEvents btnCE As System.Windows.Forms.Button
+    Friend WithEvents btnC As System.Windows.Forms.Button
+    Friend WithEvents btnCalculate As System.Windows.Forms.Button
+    Friend WithEvents btnDecimal As System.Windows.Forms.Button
+    Friend WithEvents btnPlus As System.Windows.Forms.Button
+    Friend WithEvents btn0 As System.Windows.Forms.Button
+    Friend WithEvents btn3 As System.Windows.Forms.Button
+    Friend WithEvents btn2 As System.Windows.Forms.Button
+    Friend WithEvents btn1 As System.Windows.Forms.Button
+    Friend WithEvents btn6 As System.Windows.Forms.Button
+    Friend WithEvents btn5 As System.Windows.Forms.Button
+    Friend WithEvents btn4 As System.Windows.Forms.Button
+    Friend WithEvents btn9 As System.Windows.Forms.Button
+    Friend WithEvents btn8 As System.Windows.Forms.Button
+    Friend WithEvents btn7 As System.Windows.Forms.Button
+    Friend WithEvents AxCar2 As AxCARLib.AxCar
+    Friend WithEvents btnMoreInformation As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+
+End Class

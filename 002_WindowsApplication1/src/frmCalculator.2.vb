@@ -1,0 +1,4 @@
+Partial Public Class frmCalculator
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,376 @@
+Imports System.Math
+
+Partial Public Class frmCalculator
+    Inherits System.Windows.Forms.Form
+
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
+        ResetInputs()
+
+        ' Each branch runs only when its listed inputs are positive. Otherwise no branch runs.
+        If CalcSelect = 1 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then  'cubic inch
+
+            Dim CubeInch, CubeFeet
+
+            ' A bore of 4, stroke of 3.48 and 8 cylinders give 349.8, a ratio of 1.14 and 43.7 per
+            ' cylinder.
+            CubeInch = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4 * Val(Numeric2.Value) * Val(Numeric3.Value)
+
+            ' Int rounds down, so results are truncated, not rounded, to the shown places.
+            txtOutput1.Text = (Int(CubeInch * 10)) / 10
+
+            CubeFeet = Val(Numeric1.Value) / Val(Numeric2.Value)
+
+            txtOutput2.Text = Int(CubeFeet * 100) / 100
+
+            txtOutput3.Text = Int(((CubeInch / Val(Numeric3.Value)) * 10)) / 10
+
+        ElseIf CalcSelect = 2 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 And Val(Numeric4.Value) > 0 Then
+
+            Dim BoreCI, WaterCI, PistonCI, ConversionFactor, Numerator, CalculateEO
+
+            BoreCI = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4
+
+            WaterCI = BoreCI * Val(Numeric2.Value)
+
+            PistonCI = Val(Numeric4.Value) * Val(Numeric4.Value) * 3.14159 * Val(Numeric5.Value) / 4
+
+            ' There are 16.387064 cubic centimetres per cubic inch, which puts these inputs in the
+            ' same unit as BoreCI.
+            ConversionFactor = Val(Numeric3.Value) / 16.387064
+
+            CalculateEO = Val(Numeric6.Value) / 16.387064
+
+            Numerator = (WaterCI + PistonCI + ConversionFactor) / (PistonCI + ConversionFactor - CalculateEO)
+
+            txtOutput1.Text = Int((Numerator * 100)) / 100
+
+            ' ConversionFactor and Numerator are reused here once the first result is shown.
+            ConversionFactor = Val(Numeric1.Value) / Val(Numeric2.Value)
+
+            txtOutput2.Text = Int((ConversionFactor * 100)) / 100
+
+            Numerator = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4 * Val(Numeric2.Value)
+
+            ' Multiplying by 80 and dividing by 10 gives eight times the one-cylinder volume,
+            ' truncated to 0.1.
+            txtOutput3.Text = Int((Numerator * 80)) / 10
+
+        ElseIf CalcSelect = 3 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then 'Deadweight
+
+            Dim WheelRadius
+
+            ' Only the inputs are checked, so the result can be negative. Int then rounds it
+            ' further from zero, so -1.234 shows -1.24.
+            WheelRadius = Val(Numeric3.Value) - (Val(Numeric1.Value) / 2) - Val(Numeric2.Value)
+
+            txtOutput1.Text = Int(WheelRadius * 100) / 100
+
+        ElseIf CalcSelect = 4 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then 'Turns per Mile
+
+            Dim TurnsPerMile
+
+            TurnsPerMile = Val(Numeric1.Value) * Val(Numeric3.Value) / (Val(Numeric2.Value) * 336)
+
+            txtOutput1.Text = Int(TurnsPerMile * 100) / 100
+
+            txtOutput2.Text = Int((Val(Numeric1.Value) * 10) / (60 * Val(txtOutput1.Text))) / 10
+
+            ' 1,000, rpm @ 80.6 MPH ET 8.89
+
+            txtOutput3.Text = Int((Val(Numeric2.Value) * 5280) / 3600)
+
+            ' The tachometer takes thousands of rpm, so 6500 shows as 6.5.
+            AxCar1.Value = Numeric1.Value / 1000
+
+            AxCar2.Value = Numeric2.Value
+
+        ElseIf CalcSelect = 5 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then
+
+            ' 1,000 rpm @ 80.6 MPH ET 8.89
+
+            Dim TurnsPerMile
+
+            TurnsPerMile = Val(Numeric1.Value) * Val(Numeric3.Value) / (Val(Numeric2.Value) * 336)
+
+            txtOutput1.Text = Int(TurnsPerMile * 100) / 100
+
+            txtOutput2.Text = Int((Val(Numeric1.Value) * 10) / (60 * Val(Numeric2.Value))) / 10
+
+            ' 1,000, rpm @ 80.6 MPH ET 8.89
+
+            txtOutput3.Text = Int((Val(txtOutput1.Text) * 5280) / 3600)
+
+            AxCar1.Value = Numeric1.Value / 1000
+
+            AxCar2.Value = TurnsPerMile
+
+        ElseIf CalcSelect = 6 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
+
+            Dim InchPounds
+
+            InchPounds = Val(Numeric1.Value) * Val(Numeric2.Value) / 6
+
+            txtOutput2.Text = Int((InchPounds))
+
+            txtOutput3.Text = Int(InchPounds / 6) / 10
+
+        ElseIf CalcSelect = 7 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
+
+            Dim Horsepower
+            ' For example, 400 lb-ft at 5252 rpm gives 400 hp.
+            Horsepower = Val(Numeric1.Value) * Val(Numeric2.Value) / 5252
+
+            txtOutput3.Text = Int(Horsepower * 10) / 10
+            AxCar1.Value = Numeric2.Value / 1000
+
+        ElseIf CalcSelect = 8 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
+
+            Dim Torque
+            Torque = 0.2575 * Val(Numeric1.Value) * Val(Numeric2.Value)
+
+            txtOutput3.Text = Int(Torque * 10) / 10
+
+        ElseIf CalcSelect = 9 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
+
+            Dim RPM_HP
+            RPM_HP = (Val(Numeric1.Value) * 5252) / Val(Numeric2.Value)
+
+            txtOutput3.Text = Int(RPM_HP)
+            ' For example, 400 hp at 400 lb-ft gives 5252 rpm, which the gauge shows as 5.252.
+            AxCar1.Value = RPM_HP / 1000
+
+        ElseIf CalcSelect = 10 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
+
+            Dim CalcFactor, CalcA, CalcB, CalcC
+            CalcFactor = (Val(Numeric2.Value) / Val(Numeric1.Value)) ^ 0.333333 * 6.125
+
+            ' With ETFactor 100 and MPHFactor 100 both offsets are zero. A ratio of 10 then gives
+            ' 13.19 @ 102.11.
+            CalcA = Val(My.Settings.ETFactor) / 20 - 5 + CalcFactor
+
+            CalcB = 1347.5 / CalcA
+
+            CalcC = 25 - Val(My.Settings.MPHFactor) / 4 + CalcB
+
+            txtOutput2.Text = Int(CalcA * 100) / 100 & " @ " & Int(CalcC * 100) / 100      'Street ET & MPH Conversion Factor
+
+            txtOutput3.Text = Int(CalcA * 100 * 0.641) / 100 & " @ " & Int(CalcC * 0.8 * 100) / 100  'Pro-Street ET & MPH Conversion Factor
+
+        ElseIf CalcSelect = 11 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
+
+            Dim SpeedFactor, CalcA, CalcB, CalcC, HP
+
+            If opt14.Checked Then
+
+                SpeedFactor = Val(Numeric1.Value) - 25 + (Val(My.Settings.MPHFactor) / 4)
+
+
+                CalcB = 1347.5 / SpeedFactor
+
+                ' This reverses calculation 10's ET offset, so the same ETFactor and MPHFactor
+                ' settings give consistent round trips.
+                CalcA = CalcB - (Val(My.Settings.ETFactor) / 20) + 5
+
+                ' 229.783203125 is 6.125 cubed, so this undoes the cube root and 6.125 factor used
+                ' for ET in calculation 10.
+                HP = (Val(Numeric2.Value) * 229.783203125) / (CalcA ^ 3)
+
+            Else
+
+                SpeedFactor = Val(Numeric1.Value)
+
+                ' Dividing by 0.8 undoes the Pro-Street mph scaling of calculation 10 before the
+                ' street formula is reversed.
+                CalcC = SpeedFactor / 0.8
+                CalcC = CalcC - 25 + (Val(My.Settings.MPHFactor) / 4)
+                CalcB = 1347.5 / CalcC
+                CalcA = CalcB - (Val(My.Settings.ETFactor) / 20) + 5
+                HP = (Val(Numeric2.Value) * 229.783203125) / (CalcA ^ 3)
+
+            End If
+
+            txtOutput2.Text = Int(HP * 0.85)
+
+            txtOutput3.Text = Int(HP)
+
+        ElseIf CalcSelect = 12 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then
+
+            Dim InternalGearing
+
+            InternalGearing = Val(Numeric1.Value) * Val(Numeric2.Value) * Val(Numeric3.Value) / 345600
+            txtOutput1.Text = Int(InternalGearing)
+
+        ElseIf CalcSelect = 13 And (Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0) Then
+
+            Dim TirePercent, TireFactor, DiameterPercent
+
+
+            If optNA.Checked = True Then
+                TirePercent = 0.5
+            ElseIf optTurbo.Checked = True Then
+                TirePercent = 0.6
+            Else
+                ' Any state other than optNA or optTurbo checked falls through to 0.625.
+                TirePercent = 0.625
+            End If
+
+
+            TireFactor = Val(Numeric1.Value) * Val(TirePercent) / (Val(Numeric2.Value) * 0.8)
+
+            DiameterPercent = Val(TireFactor) * 10.5
+
+            txtOutput3.Text = Int(TireFactor * 100) / 100
+
+            txtOutput2.Text = Int(DiameterPercent)
+
+
+        ElseIf CalcSelect = 14 And (Val(Numeric1.Value) > 0 And Val(Numeric3.Value) > 0) Then
+
+
+            Dim ActualMPH, YearlyInterest, YearsBorrowed, MonthlyInterest As Object, TotalPay, CalcD
+
+            Dim MonthlyPayment As Object
+
+            Dim TotalInterest, TempBalance, TempInterest, PrincipleCheck, Payment
+
+
+            ActualMPH = Val(Numeric1.Value)
+
+            YearlyInterest = Val(Numeric2.Value) / 100
+
+            YearsBorrowed = Val(Numeric3.Value)
+
+            PrincipleCheck = YearlyInterest
+
+            ' A zero rate would make both the numerator and denominator of the payment formula
+            ' zero. The tiny rate gives a payment close to the principal divided by the period
+            ' count.
+            If YearlyInterest = 0 Then YearlyInterest = 0.000001
+
+            MonthlyInterest = 12
+
+            ' With MonthlyInterest at 12 the exponent is 1, so CalcD is 1 plus the yearly rate
+            ' over 12, for example 1.005 at 6%.
+            CalcD = (1 + (YearlyInterest / MonthlyInterest)) ^ (MonthlyInterest / 12)
+
+            MonthlyPayment = Round((ActualMPH * (CalcD ^ YearsBorrowed) * (CalcD - 1)) / ((CalcD ^ YearsBorrowed) - 1), 2)
+
+
+            TotalPay = (MonthlyPayment * YearsBorrowed) - ActualMPH
+
+            TotalInterest = (MonthlyPayment) * (YearsBorrowed)
+
+            TotalInterest = 0 : TempInterest = 0
+
+            TempBalance = ActualMPH
+
+            ' YearlyInterest is reused as the loop counter, so the rate it held is no longer
+            ' available from here on.
+            For YearlyInterest = 1 To YearsBorrowed
+
+                Payment = MonthlyPayment - TempInterest
+
+                TempBalance = TempBalance - Payment
+
+                ' TempInterest cancels out, so each pass adds exactly MonthlyPayment. After n
+                ' passes TotalInterest is the total paid and TempInterest is that total minus the
+                ' principal. For example, 12000 at 6% over 12 gives 1032.80, 393.60 and 12393.60.
+                TotalInterest = TotalInterest + TempInterest + Payment
+
+                TempInterest = TotalInterest - ActualMPH
+
+
+            Next YearlyInterest
+
+            txtOutput1.Text = Round(MonthlyPayment, 2)
+
+
+            txtOutput2.Text = Round(TempInterest, 2)
+
+            txtOutput3.Text = Round(TotalInterest, 2)
+
+        ElseIf CalcSelect = 15 Then
+
+            Dim MM, CI, CC
+
+            ' This calculation has no positivity check, so zero inputs give zeros.
+            MM = Val(Numeric1.Value) * 25.4
+
+            txtOutput3.Text = Int(MM * 10) / 10
+
+            CC = Val(Numeric2.Value) * 0.0163871
+            txtOutput2.Text = (Int(CC * 10)) / 10
+
+            CI = Val(Numeric3.Value) / 0.0163871
+            ' 0.0163871 is 16.387064 / 1000. Truncation loses accuracy on a round trip: 350 gives
+            ' 5.7, and 5.7 gives 347.8.
+            txtOutput1.Text = (Int(CI * 10)) / 10
+
+
+        End If
+
+    End Sub
+
+
+    Private Sub txtFloating_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFloating.TextChanged
+
+        ' Val reads the leading number and yields 0 for text that doesn't start with one.
+        If txtFloating.Tag = "1" Then
+            Numeric1.Value = Val(txtFloating.Text)
+
+        ElseIf txtFloating.Tag = "2" Then
+            Numeric2.Value = Val(txtFloating.Text)
+
+        ElseIf txtFloating.Tag = "3" Then
+            Numeric3.Value = Val(txtFloating.Text)
+
+        ElseIf txtFloating.Tag = "4" Then
+            Numeric4.Value = Val(txtFloating.Text)
+
+        ElseIf txtFloating.Tag = "5" Then
+            Numeric5.Value = Val(txtFloating.Text)
+
+        ElseIf txtFloating.Tag = "6" Then
+            Numeric6.Value = Val(txtFloating.Text)
+
+        End If
+    End Sub
+
+
+    Private Sub Numeric2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric2.ValueChanged
+        ' InitialValue must already be allocated with rows through CalcSelect and at least 3
+        ' columns, or this line throws.
+        InitialValue(CalcSelect, 2) = Numeric2.Value
+        btnCalculate.PerformClick()
+    End Sub
+
+    Private Sub Numeric3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric3.MouseClick
+        ' Tag is set before Text because assigning Text raises TextChanged, which copies the value
+        ' into whichever input the tag names. In the other order, this value would go to the
+        ' previously tagged input.
+        txtFloating.Tag = "3"
+        txtFloating.Text = Numeric3.Value
+        txtFloating.Visible = True
+        txtFloating.Focus()
+        txtFloating.Left = Numeric3.Left + 2
+        ' Numeric3.Top is relative to the table panel, so the panel's Top is added, plus a net 16
+        ' pixels. For example, Top 30 in a panel at 100 puts the box at 146.
+        txtFloating.Top = Numeric3.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+    End Sub
+    Private Sub Numeric4_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric4.MouseClick
+        txtFloating.Tag = "4"
+        txtFloating.Text = Numeric4.Value
+        txtFloating.Visible = True
+        txtFloating.Focus()
+        txtFloating.Left = Numeric4.Left + 2
+        txtFloating.Top = Numeric4.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+    End Sub
+    Private Sub Numeric5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric5.MouseClick
+        txtFloating.Tag = "5"
+        txtFloating.Text = Numeric5.Value
+        txtFloating.Visible = True
+        txtFloating.Focus()
+        txtFloating.Left = Numeric5.Left + 2
+        txtFloating.Top = Numeric5.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+    End Sub
+End Class
