@@ -150,7 +150,16 @@ namespace CARLib
 		/// -552 is the standard DISPID_ABOUTBOX, which hosts call to show the control's about box.
 		/// </summary>
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-552)]
-		public virtual extern void AboutBox();
+		public virtual extern void AboutBox();		public virtual extern event _DCarEvents_ClickEventHandler Click;
+		public virtual extern event _DCarEvents_DblClickEventHandler DblClick;
+		public virtual extern event _DCarEvents_KeyDownEventHandler KeyDown;
+		public virtual extern event _DCarEvents_KeyPressEventHandler KeyPress;
+		public virtual extern event _DCarEvents_KeyUpEventHandler KeyUp;
+		public virtual extern event _DCarEvents_MouseDownEventHandler MouseDown;
+		public virtual extern event _DCarEvents_MouseMoveEventHandler MouseMove;
+		public virtual extern event _DCarEvents_MouseUpEventHandler MouseUp;
+		public virtual extern event _DCarEvents_ChangeEventHandler Change;
+		public virtual extern event _DCarEvents_TurnEventHandler Turn;
 	}
 	/// <summary>
 	/// Dispatch-only default interface; FHidden keeps it out of normal type-library browsing.
@@ -166,6 +175,30 @@ namespace CARLib
 		void RedrawStatic();
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-552)]
 		void AboutBox();
+	}
+	/// <summary>
+	/// Coclass interface of the gauge control: the dispatch interface and its events in one type.
+	/// </summary>
+	[ComImport, Guid("F84BA0A1-7408-11CF-BC8B-207402C10627"), CoClass(typeof(CarClass))]
+	public interface Car : _DCar, _DCarEvents_Event
+	{
+	}
+	/// <summary>
+	/// Event form of _DCarEvents: one .NET event for each outgoing call of the control.
+	/// </summary>
+	[ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+	public interface _DCarEvents_Event
+	{
+		event _DCarEvents_ClickEventHandler Click;
+		event _DCarEvents_DblClickEventHandler DblClick;
+		event _DCarEvents_KeyDownEventHandler KeyDown;
+		event _DCarEvents_KeyPressEventHandler KeyPress;
+		event _DCarEvents_KeyUpEventHandler KeyUp;
+		event _DCarEvents_MouseDownEventHandler MouseDown;
+		event _DCarEvents_MouseMoveEventHandler MouseMove;
+		event _DCarEvents_MouseUpEventHandler MouseUp;
+		event _DCarEvents_ChangeEventHandler Change;
+		event _DCarEvents_TurnEventHandler Turn;
 	}
 	[ComVisible(false)]
 	public delegate void _DCarEvents_ChangeEventHandler();
