@@ -2,6 +2,29 @@ Partial Public Class frmCalculator
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' Each calculator starts with typical inputs; the intro shows until a calculator is picked.
+    ''' </summary>
+    Private Sub frmCalculator_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Text = "Virtual Engine Calculator"
+        ToolStripStatusLabel1.Text = "Pick a calculator below or from the toolbar"
+        InitialValue(1, 1) = 4 : InitialValue(1, 2) = 3.48 : InitialValue(1, 3) = 8
+        InitialValue(2, 1) = 4 : InitialValue(2, 2) = 3.48 : InitialValue(2, 3) = 64 : InitialValue(2, 4) = 4.1 : InitialValue(2, 5) = 0.039 : InitialValue(2, 6) = 0
+        InitialValue(3, 1) = 3.48 : InitialValue(3, 2) = 5.7 : InitialValue(3, 3) = 9.025
+        InitialValue(4, 1) = 6000 : InitialValue(4, 2) = 120 : InitialValue(4, 3) = 28
+        InitialValue(5, 1) = 6000 : InitialValue(5, 2) = 4.11 : InitialValue(5, 3) = 28
+        InitialValue(6, 1) = 3.48 : InitialValue(6, 2) = 6000
+        InitialValue(7, 1) = 400 : InitialValue(7, 2) = 5252
+        InitialValue(8, 1) = 250 : InitialValue(8, 2) = 8
+        InitialValue(9, 1) = 400 : InitialValue(9, 2) = 400
+        InitialValue(10, 1) = 350 : InitialValue(10, 2) = 3500
+        InitialValue(11, 1) = 102 : InitialValue(11, 2) = 3500
+        InitialValue(12, 1) = 6500 : InitialValue(12, 2) = 350 : InitialValue(12, 3) = 85
+        InitialValue(13, 1) = 400 : InitialValue(13, 2) = 8
+        InitialValue(14, 1) = 12000 : InitialValue(14, 2) = 6 : InitialValue(14, 3) = 12
+        InitialValue(15, 1) = 1 : InitialValue(15, 2) = 350 : InitialValue(15, 3) = 5.7
+    End Sub
+
+    ''' <summary>
     ''' Hides every part that a calculator or the calibration shows, and the intro over the display,
     ''' and puts back what single calculators move. Input values are left alone: their ValueChanged
     ''' would store them under the new CalcSelect.

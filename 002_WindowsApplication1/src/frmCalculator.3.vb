@@ -7,6 +7,172 @@ Partial Public Class frmCalculator
 #Region "General"
 
     '-- Here is the Code to the Calculators -------------------------------
+#Region "btnDisplacement"
+    Private Sub btnDisplacement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisplacement.Click
+        CalcSelect = 1
+        ToolStripStatusLabel1.Text = "Engine Displacement Calculator"
+        TableLayoutPanel1.Visible = False
+        ClearDisplay()
+        TableLayoutPanel1.Width = 585
+        Label1.Visible = True
+        Label2.Visible = True
+        Label3.Visible = True
+        Label7.Visible = True
+        Label8.Visible = True
+        Label9.Visible = True
+        Numeric1.Visible = True
+        Numeric2.Visible = True
+        Numeric3.Visible = True
+        txtOutput1.Visible = True
+        txtOutput2.Visible = True
+        txtOutput3.Visible = True
+        Numeric1.Increment = 0.01
+        Numeric1.DecimalPlaces = 3
+        Numeric2.Increment = 0.01
+        Numeric2.DecimalPlaces = 3
+        Numeric3.Increment = 1
+        Numeric3.DecimalPlaces = 0
+        Label1.Text = "Bore (in)"
+        Label2.Text = "Stroke (in)"
+        Label3.Text = "# of Cylinders"
+        Numeric1.Value = InitialValue(1, 1)
+        Numeric2.Value = InitialValue(1, 2)
+        Numeric3.Value = InitialValue(1, 3)
+        Label7.Text = "Cylinder (ci)"
+        Label8.Text = "Bore/Stroke Ratio"
+        Label9.Text = "Displacement (ci)"
+        btnCalculate.PerformClick()
+        TableLayoutPanel1.Visible = True
+    End Sub
+#End Region
+#Region "btnCompressionRatio"
+    Private Sub btnCompressionRatio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompressionRatio.Click
+        CalcSelect = 2
+        ToolStripStatusLabel1.Text = "Compression Ratio Calculator"
+        TableLayoutPanel1.Visible = False
+        ClearDisplay()
+        TableLayoutPanel1.Width = 585
+        Label1.Visible = True
+        Label2.Visible = True
+        Label3.Visible = True
+        Label4.Visible = True
+        Label5.Visible = True
+        Label6.Visible = True
+        Label7.Visible = True
+        Label8.Visible = True
+        Label9.Visible = True
+        Numeric1.Visible = True
+        Numeric2.Visible = True
+        Numeric3.Visible = True
+        Numeric4.Visible = True
+        Numeric5.Visible = True
+        Numeric6.Visible = True
+        txtOutput1.Visible = True
+        txtOutput2.Visible = True
+        txtOutput3.Visible = True
+        Numeric1.Increment = 0.01
+        Numeric1.DecimalPlaces = 3
+        Numeric2.Increment = 0.01
+        Numeric2.DecimalPlaces = 3
+        Numeric3.Increment = 0.1
+        Numeric3.DecimalPlaces = 1
+        Numeric4.Increment = 0.01
+        Numeric4.DecimalPlaces = 3
+        Numeric5.Increment = 0.001
+        Numeric5.DecimalPlaces = 3
+        Numeric6.Increment = 0.1
+        Numeric6.DecimalPlaces = 1
+        Label1.Text = "Bore (in)"
+        Label2.Text = "Stroke (in)"
+        Label3.Text = "Chamber (cc)"
+        Label4.Text = "Gasket Bore (in)"
+        Label5.Text = "Gasket (in)"
+        Label6.Text = "Dome (cc)"
+        Numeric1.Value = InitialValue(2, 1)
+        Numeric2.Value = InitialValue(2, 2)
+        Numeric3.Value = InitialValue(2, 3)
+        Numeric4.Value = InitialValue(2, 4)
+        Numeric5.Value = InitialValue(2, 5)
+        Numeric6.Value = InitialValue(2, 6)
+        Label7.Text = "8 Cyl (ci)"
+        Label8.Text = "Bore/Stroke"
+        Label9.Text = "Comp Ratio"
+        btnCalculate.PerformClick()
+        TableLayoutPanel1.Visible = True
+    End Sub
+#End Region
+#Region "btnCompressionHeight"
+    Private Sub btnCompressionHeight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompressionHeight.Click
+        CalcSelect = 3
+        ToolStripStatusLabel1.Text = "Piston Compression Height Calculator"
+        TableLayoutPanel1.Visible = False
+        ClearDisplay()
+        TableLayoutPanel1.Width = 585
+        Label1.Visible = True
+        Label2.Visible = True
+        Label3.Visible = True
+        Label9.Visible = True
+        Numeric1.Visible = True
+        Numeric2.Visible = True
+        Numeric3.Visible = True
+        txtOutput1.Visible = True
+        Numeric1.Increment = 0.01
+        Numeric1.DecimalPlaces = 3
+        Numeric2.Increment = 0.01
+        Numeric2.DecimalPlaces = 3
+        Numeric3.Increment = 0.001
+        Numeric3.DecimalPlaces = 3
+        Label1.Text = "Stroke (in)"
+        Label2.Text = "Rod Length (in)"
+        Label3.Text = "Deck Height (in)"
+        Numeric1.Value = InitialValue(3, 1)
+        Numeric2.Value = InitialValue(3, 2)
+        Numeric3.Value = InitialValue(3, 3)
+        Label9.Text = "Compression Height (in)"
+        btnCalculate.PerformClick()
+        TableLayoutPanel1.Visible = True
+    End Sub
+#End Region
+#Region "btnGearing"
+    Private Sub btnGearing_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGearing.Click
+        CalcSelect = 4
+        ToolStripStatusLabel1.Text = "Rear Gear Ratio Calculator"
+        TableLayoutPanel1.Visible = False
+        ClearDisplay()
+        TableLayoutPanel1.Width = 385
+        AxCar1.Visible = True
+        AxCar2.Visible = True
+        Label1.Visible = True
+        Label2.Visible = True
+        Label3.Visible = True
+        Label7.Visible = True
+        Label8.Visible = True
+        Label9.Visible = True
+        Numeric1.Visible = True
+        Numeric2.Visible = True
+        Numeric3.Visible = True
+        txtOutput1.Visible = True
+        txtOutput2.Visible = True
+        txtOutput3.Visible = True
+        Numeric1.Increment = 50
+        Numeric1.DecimalPlaces = 0
+        Numeric2.Increment = 1
+        Numeric2.DecimalPlaces = 0
+        Numeric3.Increment = 0.5
+        Numeric3.DecimalPlaces = 1
+        Label1.Text = "RPM"
+        Label2.Text = "Speed (mph)"
+        Label3.Text = "Tire Dia (in)"
+        Numeric1.Value = InitialValue(4, 1)
+        Numeric2.Value = InitialValue(4, 2)
+        Numeric3.Value = InitialValue(4, 3)
+        Label7.Text = "Speed (ft/sec)"
+        Label8.Text = "Tire (rev/sec)"
+        Label9.Text = "Gear Ratio"
+        btnCalculate.PerformClick()
+        TableLayoutPanel1.Visible = True
+    End Sub
+#End Region
 #Region "btnMPH"
     Private Sub btnMPH_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMPH.Click
         CalcSelect = 5
@@ -299,6 +465,8 @@ Partial Public Class frmCalculator
         Label7.Text = "            Injector Size (#/hour)"
         Label8.Text = "Injector Size (cc/min)"
         Panel3.Visible = True
+        ' The options lie under the lowest row of the table, which is empty here: bring them over it.
+        Panel3.BringToFront()
         btnCalculate.PerformClick()
         TableLayoutPanel1.Visible = True
     End Sub
@@ -385,52 +553,55 @@ Partial Public Class frmCalculator
     ''' Menu entries only forward to the matching button, so each calculator is set up in one place.
     ''' As with any PerformClick, nothing happens while that button is hidden or disabled.
     ''' </summary>
-    Private Sub CarburetorFlowCFMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CarburetorFlowCFMToolStripMenuItem.Click
+    Private Sub CarburetorFlowCFMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CarburetorFlowCFMToolStripMenuItem.Click, EngineFlowCFMToolStripMenuItem.Click, ToolStripDropDownButton8.Click
         btnFlowCFM.PerformClick()
     End Sub
-    Private Sub CompressionRatioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompressionRatioToolStripMenuItem.Click
+    Private Sub CompressionRatioToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompressionRatioToolStripMenuItem.Click, CompressionRatioToolStripMenuItem1.Click, ToolStripDropDownButton7.Click
         btnCompressionRatio.PerformClick()
     End Sub
-    Private Sub CompressionHeightToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompressionHeightToolStripMenuItem.Click
+    Private Sub CompressionHeightToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompressionHeightToolStripMenuItem.Click, CompressionHeightToolStripMenuItem1.Click
         btnCompressionHeight.PerformClick()
     End Sub
-    Private Sub InjectorSizingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InjectorSizingToolStripMenuItem.Click
+    Private Sub InjectorSizingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InjectorSizingToolStripMenuItem.Click, InjectorSizingToolStripMenuItem1.Click
         btnInjector.PerformClick()
     End Sub
-    Private Sub GearRatioCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GearRatioCalculatorToolStripMenuItem.Click
+    Private Sub GearRatioCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GearRatioCalculatorToolStripMenuItem.Click, RearGearRatioToolStripMenuItem.Click, ToolStripDropDownButton9.Click
         btnGearing.PerformClick()
     End Sub
-    Private Sub MPHCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MPHCalculatorToolStripMenuItem.Click
+    Private Sub MPHCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MPHCalculatorToolStripMenuItem.Click, MPHCalculatorToolStripMenuItem1.Click
         btnMPH.PerformClick()
     End Sub
-    Private Sub RPMCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RPMCalculatorToolStripMenuItem.Click
+    Private Sub RPMCalculatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RPMCalculatorToolStripMenuItem.Click, RPMCalculatorToolStripMenuItem1.Click
         btnRPM.PerformClick()
     End Sub
-    Private Sub ApproximateHorsepowerFromHeadFlowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApproximateHorsepowerFromHeadFlowToolStripMenuItem.Click
+    Private Sub ApproximateHorsepowerFromHeadFlowToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApproximateHorsepowerFromHeadFlowToolStripMenuItem.Click, ApproximateHorsepowerFromCylinderHeadFlowToolStripMenuItem.Click
         btnHeadFlow.PerformClick()
     End Sub
     ''' <summary>
     ''' Both trap-speed menu entries open the same calculator through btnPowerfromMPH.
     ''' </summary>
-    Private Sub ApproximateHorsepowerFromTrapSpeedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApproximateHorsepowerFromTrapSpeedToolStripMenuItem.Click
+    Private Sub ApproximateHorsepowerFromTrapSpeedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApproximateHorsepowerFromTrapSpeedToolStripMenuItem.Click, ApproximateHorsepowerFromTrapSpeedToolStripMenuItem2.Click
         btnPowerfromMPH.PerformClick()
     End Sub
-    Private Sub HorsepowerFromTorqueAndRPMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HorsepowerFromTorqueAndRPMToolStripMenuItem.Click
+    Private Sub HorsepowerFromTorqueAndRPMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HorsepowerFromTorqueAndRPMToolStripMenuItem.Click, HorsepowerFromEngineTorqueAndRToolStripMenuItem.Click, ToolStripDropDownButton10.Click
         btnHorsepower.PerformClick()
     End Sub
     ''' <summary>
     ''' HoToolStripMenuItem opens the ET and MPH estimate.
     ''' </summary>
-    Private Sub HoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HoToolStripMenuItem.Click
+    Private Sub HoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HoToolStripMenuItem.Click, EstimatedETAndMPHFromEngineHorsepowerToolStripMenuItem.Click, ToolStripDropDownButton11.Click
         btnET.PerformClick()
     End Sub
-    Private Sub ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1.Click
+    Private Sub ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1.Click, ApproximateHorsepowerFromTrapSpeedToolStripMenuItem3.Click
         btnPowerfromMPH.PerformClick()
+    End Sub
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click, ToolStripButton2.Click
+        btnDisplacement.PerformClick()
     End Sub
     ''' <summary>
     ''' The drop-down button opens the unit conversion calculator.
     ''' </summary>
-    Private Sub ToolStripDropDownButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripDropDownButton6.Click
+    Private Sub ToolStripDropDownButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripDropDownButton6.Click, ToolStripButton3.Click
         btnUnitCoversion.PerformClick()
     End Sub
 #End Region
@@ -452,8 +623,8 @@ Partial Public Class frmCalculator
     End Sub
     ''' <summary>
     ''' Windows Forms raises Click before MouseClick, so Numeric1_Click first hides txtFloating and
-    ''' this handler then shows it again over Numeric1. Numeric3 to Numeric6 have no MouseClick
-    ''' handler, so clicking them leaves the box hidden.
+    ''' this handler then shows it again over Numeric1. Numeric2 to Numeric6 do the same in their own
+    ''' MouseClick handlers.
     ''' </summary>
     Private Sub Numeric1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric1.MouseClick
         ' Tag holds the input number as the String "1", while Numeric1.Tag and InputBox hold
@@ -539,6 +710,21 @@ Partial Public Class frmCalculator
     Private Sub btn9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn9.Click
         txtFloating.Focus()
         SendKeys.Send("9")
+    End Sub
+    Private Sub btnCE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCE.Click
+        txtFloating.Text = ""
+        txtFloating.Focus()
+    End Sub
+    Private Sub btnPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlus.Click
+        ' Every input has the designer's Minimum of -100; a value whose negative lies below it stays.
+        If -Val(txtFloating.Text) >= Numeric1.Minimum Then txtFloating.Text = -Val(txtFloating.Text)
+        txtFloating.Focus()
+    End Sub
+    Private Sub btnC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnC.Click
+        txtFloating.Visible = False
+        For Each input As NumericUpDown In New NumericUpDown() {Numeric1, Numeric2, Numeric3, Numeric4, Numeric5, Numeric6}
+            If input.Visible Then input.Value = 0
+        Next
     End Sub
 #End Region
 

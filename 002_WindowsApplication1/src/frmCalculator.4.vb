@@ -344,6 +344,38 @@ Partial Public Class frmCalculator
         btnCalculate.PerformClick()
     End Sub
 
+    Private Sub Numeric1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric1.ValueChanged
+        InitialValue(CalcSelect, 1) = Numeric1.Value
+        btnCalculate.PerformClick()
+    End Sub
+
+    Private Sub Numeric3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric3.ValueChanged
+        InitialValue(CalcSelect, 3) = Numeric3.Value
+        btnCalculate.PerformClick()
+    End Sub
+
+    Private Sub Numeric4_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric4.ValueChanged
+        InitialValue(CalcSelect, 4) = Numeric4.Value
+        btnCalculate.PerformClick()
+    End Sub
+
+    Private Sub Numeric5_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric5.ValueChanged
+        InitialValue(CalcSelect, 5) = Numeric5.Value
+        btnCalculate.PerformClick()
+    End Sub
+
+    Private Sub Numeric6_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric6.ValueChanged
+        InitialValue(CalcSelect, 6) = Numeric6.Value
+        btnCalculate.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The 1/4 or 1/8 mile and the induction options change the result at once.
+    ''' </summary>
+    Private Sub opt14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opt14.Click, opt18.Click, optNA.Click, optSuper.Click, optTurbo.Click
+        btnCalculate.PerformClick()
+    End Sub
+
     Private Sub Numeric3_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric3.MouseClick
         ' Tag is set before Text because assigning Text raises TextChanged, which copies the value
         ' into whichever input the tag names. In the other order, this value would go to the
@@ -372,5 +404,13 @@ Partial Public Class frmCalculator
         txtFloating.Focus()
         txtFloating.Left = Numeric5.Left + 2
         txtFloating.Top = Numeric5.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+    End Sub
+    Private Sub Numeric6_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric6.MouseClick
+        txtFloating.Tag = "6"
+        txtFloating.Text = Numeric6.Value
+        txtFloating.Visible = True
+        txtFloating.Focus()
+        txtFloating.Left = Numeric6.Left + 2
+        txtFloating.Top = Numeric6.Top + 44 + Val(TableLayoutPanel1.Top) - 28
     End Sub
 End Class
