@@ -47,4 +47,83 @@ Partial Public Class frmCalculator
         txtOutput1.Text = "" : txtOutput2.Text = "" : txtOutput3.Text = ""
     End Sub
 
+    ''' <summary>
+    ''' Brings back the calculator that CalcSelect names, with its inputs and results, or the intro.
+    ''' </summary>
+    Private Sub ShowCalculator()
+        If CalcSelect = 0 Then
+            lblIntro.Visible = True : PictureBoxLogo.Visible = True
+        Else
+            CType(New Button() {Nothing, btnDisplacement, btnCompressionRatio, btnCompressionHeight, btnGearing, btnMPH, btnPistonSpeed, btnHorsepower, _
+                btnHeadFlow, btnRPM, btnET, btnPowerfromMPH, btnFlowCFM, btnInjector, btnPayments, btnUnitCoversion}(CalcSelect), Button).PerformClick()
+        End If
+    End Sub
+
+    Private Sub btnCalibration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalibration.Click
+        frmLegend.Show()
+    End Sub
+
+    Private Sub btnMoreInformation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMoreInformation.Click, PictureBox1.Click
+        frm_Dyno.Show()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Process.Start(myTargetOrder)
+    End Sub
+
+    ''' <summary>
+    ''' "Calibration" and "Go" open the calibration panel alone, with the stored factors and the ET
+    ''' calculator's horsepower and weight.
+    ''' </summary>
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, btnStartCalibration.Click
+        ClearDisplay()
+        TrackBar1.Value = My.Settings.ETFactor
+        TrackBar2.Value = My.Settings.MPHFactor
+        txtCalibrationHP.Text = InitialValue(10, 1)
+        txtCalibrationWeight.Text = InitialValue(10, 2)
+        Panel4.Visible = True
+    End Sub
+
+    Private Sub CalibrationPreview(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged, TrackBar2.ValueChanged, txtCalibrationHP.TextChanged, txtCalibrationWeight.TextChanged
+        txtCalibration4.Text = "" : txtCalibration8.Text = ""
+        If Val(txtCalibrationHP.Text) > 0 And Val(txtCalibrationWeight.Text) > 0 Then
+            EstimateET(Val(txtCalibrationHP.Text), Val(txtCalibrationWeight.Text), TrackBar1.Value, TrackBar2.Value, txtCalibration4, txtCalibration8)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' "Finished" keeps the factors; My.Application saves them when the program closes.
+    ''' </summary>
+    Private Sub btnSaveCalibration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveCalibration.Click
+        My.Settings.ETFactor = TrackBar1.Value
+        My.Settings.MPHFactor = TrackBar2.Value
+        Panel4.Visible = False
+        ShowCalculator()
+    End Sub
+
+    ''' <summary>
+    ''' "Save" writes the InitialValue table as plain text, one value a line, row by row.
+    ''' </summary>
+    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+        If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
+            Dim Lines As New List(Of String)
+            For Each Value As Double In InitialValue
+                Lines.Add(Trim(Str(Value)))
+            Next
+            IO.File.WriteAllLines(SaveFileDialog1.FileName, Lines)
+        End If
+    End Sub
+
+    Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
+            Dim Lines() As String = IO.File.ReadAllLines(OpenFileDialog1.FileName)
+            For i As Integer = 0 To 15
+                For j As Integer = 0 To 6
+                    InitialValue(i, j) = Val(Lines(i * 7 + j))
+                Next
+            Next
+            If CalcSelect > 0 Then ShowCalculator()
+        End If
+    End Sub
+
 End Class

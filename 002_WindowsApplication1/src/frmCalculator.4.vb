@@ -141,20 +141,7 @@ Partial Public Class frmCalculator
 
         ElseIf CalcSelect = 10 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
 
-            Dim CalcFactor, CalcA, CalcB, CalcC
-            CalcFactor = (Val(Numeric2.Value) / Val(Numeric1.Value)) ^ 0.333333 * 6.125
-
-            ' With ETFactor 100 and MPHFactor 100 both offsets are zero. A ratio of 10 then gives
-            ' 13.19 @ 102.11.
-            CalcA = Val(My.Settings.ETFactor) / 20 - 5 + CalcFactor
-
-            CalcB = 1347.5 / CalcA
-
-            CalcC = 25 - Val(My.Settings.MPHFactor) / 4 + CalcB
-
-            txtOutput2.Text = Int(CalcA * 100) / 100 & " @ " & Int(CalcC * 100) / 100      'Street ET & MPH Conversion Factor
-
-            txtOutput3.Text = Int(CalcA * 100 * 0.641) / 100 & " @ " & Int(CalcC * 0.8 * 100) / 100  'Pro-Street ET & MPH Conversion Factor
+            EstimateET(Val(Numeric1.Value), Val(Numeric2.Value), Val(My.Settings.ETFactor), Val(My.Settings.MPHFactor), txtOutput2, txtOutput3)
 
         ElseIf CalcSelect = 11 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
 
@@ -309,6 +296,29 @@ Partial Public Class frmCalculator
 
         End If
 
+    End Sub
+
+
+    ''' <summary>
+    ''' Calculation 10, which the calibration preview shares: the ET and MPH that a horsepower and a
+    ''' weight give with the two calibration factors, for the 1/4 mile (Quarter) and 1/8 mile (Eighth).
+    ''' </summary>
+    Private Sub EstimateET(ByVal Power As Double, ByVal Weight As Double, ByVal ETFactor As Double, ByVal MPHFactor As Double, ByVal Quarter As TextBox, ByVal Eighth As TextBox)
+
+        Dim CalcFactor, CalcA, CalcB, CalcC
+        CalcFactor = (Weight / Power) ^ 0.333333 * 6.125
+
+        ' With ETFactor 100 and MPHFactor 100 both offsets are zero. A ratio of 10 then gives
+        ' 13.19 @ 102.11.
+        CalcA = ETFactor / 20 - 5 + CalcFactor
+
+        CalcB = 1347.5 / CalcA
+
+        CalcC = 25 - MPHFactor / 4 + CalcB
+
+        Quarter.Text = Int(CalcA * 100) / 100 & " @ " & Int(CalcC * 100) / 100      'Street ET & MPH Conversion Factor
+
+        Eighth.Text = Int(CalcA * 100 * 0.641) / 100 & " @ " & Int(CalcC * 0.8 * 100) / 100  'Pro-Street ET & MPH Conversion Factor
     End Sub
 
 

@@ -142,7 +142,7 @@ Public Class CalculatorTests
     End Sub
 
     ''' <summary>Mono's NumericUpDown raises no Click or MouseClick from its text box; raise them as Windows does.</summary>
-    Private Shared Sub ClickInput(input As NumericUpDown)
+    Private Shared Sub ClickInput(input As Control)
         Dim flags As System.Reflection.BindingFlags = System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.NonPublic
         GetType(Control).GetMethod("OnClick", flags).Invoke(input, {EventArgs.Empty})
         GetType(Control).GetMethod("OnMouseClick", flags).Invoke(input, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
@@ -198,6 +198,87 @@ Public Class CalculatorTests
             Press(form, "5", form.btn5)
             Assert.Equal("11.7", form.txtOutput1.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub LegendAndBrochureOpenTheirWindows()
+        Using form As New frmCalculator()
+            form.Show()
+            form.btnCalibration.PerformClick()
+            Assert.True(Application.OpenForms.OfType(Of frmLegend)().Single().Visible)
+            Application.OpenForms.OfType(Of frmLegend)().Single().Close()
+            For Each opens As Action In {Sub() form.btnMoreInformation.PerformClick(), Sub() ClickInput(form.PictureBox1)}
+                opens()
+                Assert.True(Application.OpenForms.OfType(Of frm_Dyno)().Single().Visible)
+                Application.OpenForms.OfType(Of frm_Dyno)().Single().Close()
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CalibrationPreviewsAndKeepsTheFactors()
+        Using form As New frmCalculator()
+            form.Show()
+            Calculate(form, "btnET", "350;3500")
+            form.btnStartCalibration.PerformClick()
+            Assert.True(form.Panel4.Visible)
+            Assert.False(form.Panel5.Visible Or form.lblIntro.Visible Or form.Numeric1.Visible)
+            Assert.Equal({"350", "3500", "13.19 @ 102.11"}, {form.txtCalibrationHP.Text, form.txtCalibrationWeight.Text, form.txtCalibration4.Text})
+            form.TrackBar1.Value = 110
+            form.TrackBar2.Value = 120
+            Assert.Equal("13.69 @ 93.38", form.txtCalibration4.Text)
+            Dim eighth As String = form.txtCalibration8.Text
+            form.btnSaveCalibration.PerformClick()
+            Assert.False(form.Panel4.Visible)
+            Assert.Equal({"13.69 @ 93.38", eighth}, {form.txtOutput2.Text, form.txtOutput3.Text})
+            ' "Calibration" reopens the panel with the stored factors, not the last unsaved move.
+            form.btnExit.PerformClick()
+            form.TrackBar1.Value = 90
+            form.btnExit.PerformClick()
+            Assert.Equal({110, 120}, {form.TrackBar1.Value, form.TrackBar2.Value})
+        End Using
+    End Sub
+
+    ''' <summary>Answers the file dialog that opens next by clicking one of its buttons, as a user would.</summary>
+    Private Shared Sub Answer(button As String)
+        Dim timer As New Timer() With {.Interval = 200}
+        AddHandler timer.Tick,
+            Sub()
+                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                    timer.Dispose()
+                    dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                Next
+            End Sub
+        timer.Start()
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndLoadRoundTripTheInputs()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        Using form As New frmCalculator()
+            form.Show()
+            Calculate(form, "btnDisplacement", "4.03")
+            Calculate(form, "btnHorsepower", "300")
+            form.SaveFileDialog1.FileName = file
+            Answer("Cancel")
+            form.btnHelp.PerformClick()
+            Assert.False(IO.File.Exists(file))
+            Answer("Save")
+            form.btnHelp.PerformClick()
+            Calculate(form, "btnHorsepower", "200")
+            Calculate(form, "btnDisplacement", "3.5")
+            form.OpenFileDialog1.FileName = file
+            Answer("Cancel")
+            form.btnLoad.PerformClick()
+            Assert.Equal(3.5D, form.Numeric1.Value)
+            Answer("Open")
+            form.btnLoad.PerformClick()
+            Assert.Equal({4.03D, 3.48D}, {form.Numeric1.Value, form.Numeric2.Value})
+            Assert.Equal("355.1", form.txtOutput1.Text)
+            form.btnHorsepower.PerformClick()
+            Assert.Equal(300D, form.Numeric1.Value)
+        End Using
+        IO.File.Delete(file)
     End Sub
 
 End Class
