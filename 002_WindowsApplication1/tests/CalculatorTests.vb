@@ -239,46 +239,47 @@ Public Class CalculatorTests
         End Using
     End Sub
 
-    ''' <summary>Answers the file dialog that opens next by clicking one of its buttons, as a user would.</summary>
-    Private Shared Sub Answer(button As String)
-        Dim timer As New Timer() With {.Interval = 200}
-        AddHandler timer.Tick,
-            Sub()
-                For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                    timer.Dispose()
-                    dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
-                Next
-            End Sub
-        timer.Start()
+    ''' <summary>Clicks a button that opens a file dialog, and answers the dialog by clicking one of its buttons, as a user would.</summary>
+    Private Shared Sub Answer(opens As Button, button As String)
+        Using timer As New Timer() With {.Interval = 300}
+            ' Mono's dialog lists the folder on another thread; like a user, wait a moment after it shows.
+            Dim seen As Boolean = False
+            AddHandler timer.Tick,
+                Sub()
+                    For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal And f.Visible).ToList()
+                        If seen Then dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
+                        seen = True
+                    Next
+                End Sub
+            timer.Start()
+            opens.PerformClick()
+        End Using
     End Sub
 
     <Fact>
     Public Sub SaveAndLoadRoundTripTheInputs()
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+        Dim file As String = IO.Path.Combine(folder, "inputs.txt")
         Using form As New frmCalculator()
             form.Show()
             Calculate(form, "btnDisplacement", "4.03")
             Calculate(form, "btnHorsepower", "300")
             form.SaveFileDialog1.FileName = file
-            Answer("Cancel")
-            form.btnHelp.PerformClick()
+            Answer(form.btnHelp, "Cancel")
             Assert.False(IO.File.Exists(file))
-            Answer("Save")
-            form.btnHelp.PerformClick()
+            Answer(form.btnHelp, "Save")
             Calculate(form, "btnHorsepower", "200")
             Calculate(form, "btnDisplacement", "3.5")
             form.OpenFileDialog1.FileName = file
-            Answer("Cancel")
-            form.btnLoad.PerformClick()
+            Answer(form.btnLoad, "Cancel")
             Assert.Equal(3.5D, form.Numeric1.Value)
-            Answer("Open")
-            form.btnLoad.PerformClick()
+            Answer(form.btnLoad, "Open")
             Assert.Equal({4.03D, 3.48D}, {form.Numeric1.Value, form.Numeric2.Value})
             Assert.Equal("355.1", form.txtOutput1.Text)
             form.btnHorsepower.PerformClick()
             Assert.Equal(300D, form.Numeric1.Value)
         End Using
-        IO.File.Delete(file)
+        IO.Directory.Delete(folder, True)
     End Sub
 
 End Class
