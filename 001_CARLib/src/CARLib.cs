@@ -150,7 +150,8 @@ namespace CARLib
 		/// -552 is the standard DISPID_ABOUTBOX, which hosts call to show the control's about box.
 		/// </summary>
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(-552)]
-		public virtual extern void AboutBox();		public virtual extern event _DCarEvents_ClickEventHandler Click;
+		public virtual extern void AboutBox();
+		public virtual extern event _DCarEvents_ClickEventHandler Click;
 		public virtual extern event _DCarEvents_DblClickEventHandler DblClick;
 		public virtual extern event _DCarEvents_KeyDownEventHandler KeyDown;
 		public virtual extern event _DCarEvents_KeyPressEventHandler KeyPress;
