@@ -630,7 +630,7 @@ Partial Public Class frmCalculator
         ' Tag holds the input number as the String "1", while Numeric1.Tag and InputBox hold
         ' Integers. Compare it as text or convert it first.
         txtFloating.Tag = "1"
-        txtFloating.Text = CStr(Numeric1.Value)
+        txtFloating.Text = Numeric1.Value.ToString(Globalization.CultureInfo.InvariantCulture)
         txtFloating.Visible = True
         txtFloating.Focus()
         ' Top works out to Numeric1.Top + TableLayoutPanel1.Top + 16. With the panel at Top 43 and
@@ -678,7 +678,7 @@ Partial Public Class frmCalculator
     End Sub
     Private Sub Numeric2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric2.MouseClick
         txtFloating.Tag = "2"
-        txtFloating.Text = CStr(Numeric2.Value)
+        txtFloating.Text = Numeric2.Value.ToString(Globalization.CultureInfo.InvariantCulture)
         txtFloating.Visible = True
         txtFloating.Focus()
         txtFloating.Left = Numeric2.Left + 2 : txtFloating.Top = Numeric2.Top + 44 + Val(TableLayoutPanel1.Top) - 28
@@ -717,7 +717,7 @@ Partial Public Class frmCalculator
     End Sub
     Private Sub btnPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlus.Click
         ' Every input has the designer's Minimum of -100; a value whose negative lies below it stays.
-        If -Val(txtFloating.Text) >= Numeric1.Minimum Then txtFloating.Text = -Val(txtFloating.Text)
+        If -Val(txtFloating.Text) >= Numeric1.Minimum Then txtFloating.Text = (-Val(txtFloating.Text)).ToString(Globalization.CultureInfo.InvariantCulture)
         txtFloating.Focus()
     End Sub
     Private Sub btnC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnC.Click

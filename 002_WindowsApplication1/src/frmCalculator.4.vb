@@ -40,7 +40,7 @@ Partial Public Class frmCalculator
 
             CalculateEO = Val(Numeric6.Value) / 16.387064
 
-            Numerator = (WaterCI + PistonCI + ConversionFactor) / (PistonCI + ConversionFactor - CalculateEO)
+            Numerator = (WaterCI + PistonCI + ConversionFactor - CalculateEO) / (PistonCI + ConversionFactor - CalculateEO)
 
             txtOutput1.Text = Int((Numerator * 100)) / 100
 
@@ -73,7 +73,7 @@ Partial Public Class frmCalculator
 
             txtOutput1.Text = Int(TurnsPerMile * 100) / 100
 
-            txtOutput2.Text = Int((Val(Numeric1.Value) * 10) / (60 * Val(txtOutput1.Text))) / 10
+            txtOutput2.Text = Int((Val(Numeric1.Value) * 10) / (60 * CDbl(txtOutput1.Text))) / 10
 
             ' 1,000, rpm @ 80.6 MPH ET 8.89
 
@@ -98,7 +98,7 @@ Partial Public Class frmCalculator
 
             ' 1,000, rpm @ 80.6 MPH ET 8.89
 
-            txtOutput3.Text = Int((Val(txtOutput1.Text) * 5280) / 3600)
+            txtOutput3.Text = Int((CDbl(txtOutput1.Text) * 5280) / 3600)
 
             AxCar1.Value = Numeric1.Value / 1000
 
@@ -391,7 +391,7 @@ Partial Public Class frmCalculator
         ' into whichever input the tag names. In the other order, this value would go to the
         ' previously tagged input.
         txtFloating.Tag = "3"
-        txtFloating.Text = Numeric3.Value
+        txtFloating.Text = Numeric3.Value.ToString(Globalization.CultureInfo.InvariantCulture)
         txtFloating.Visible = True
         txtFloating.Focus()
         txtFloating.Left = Numeric3.Left + 2
@@ -401,7 +401,7 @@ Partial Public Class frmCalculator
     End Sub
     Private Sub Numeric4_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric4.MouseClick
         txtFloating.Tag = "4"
-        txtFloating.Text = Numeric4.Value
+        txtFloating.Text = Numeric4.Value.ToString(Globalization.CultureInfo.InvariantCulture)
         txtFloating.Visible = True
         txtFloating.Focus()
         txtFloating.Left = Numeric4.Left + 2
@@ -409,7 +409,7 @@ Partial Public Class frmCalculator
     End Sub
     Private Sub Numeric5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric5.MouseClick
         txtFloating.Tag = "5"
-        txtFloating.Text = Numeric5.Value
+        txtFloating.Text = Numeric5.Value.ToString(Globalization.CultureInfo.InvariantCulture)
         txtFloating.Visible = True
         txtFloating.Focus()
         txtFloating.Left = Numeric5.Left + 2
@@ -417,7 +417,7 @@ Partial Public Class frmCalculator
     End Sub
     Private Sub Numeric6_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric6.MouseClick
         txtFloating.Tag = "6"
-        txtFloating.Text = Numeric6.Value
+        txtFloating.Text = Numeric6.Value.ToString(Globalization.CultureInfo.InvariantCulture)
         txtFloating.Visible = True
         txtFloating.Focus()
         txtFloating.Left = Numeric6.Left + 2

@@ -55,6 +55,7 @@ Public Class CalculatorTests
     <Theory>
     <InlineData("btnDisplacement", "4;3.48;8", "349.8;1.14;43.7", "")>
     <InlineData("btnCompressionRatio", "4;3.48;64;4.1;0.039;0", "10.89;1.14;349.8", "")>
+    <InlineData("btnCompressionRatio", "4;3.48;64;4.1;0.039;5", "11.62;1.14;349.8", "")>
     <InlineData("btnCompressionHeight", "3.48;5.7;9.025", "1.58;;", "")>
     <InlineData("btnGearing", "6000;120;28", "4.16;24;176", "6;120")>
     <InlineData("btnMPH", "6000;4.11;28", "121.65;24.3;178", "6;121.655")>
@@ -196,7 +197,7 @@ Public Class CalculatorTests
             Assert.True(form.txtFloating.Visible)
             form.btnCE.PerformClick()
             Press(form, "5", form.btn5)
-            Assert.Equal("11.7", form.txtOutput1.Text)
+            Assert.Equal("11.62", form.txtOutput1.Text)
         End Using
     End Sub
 
