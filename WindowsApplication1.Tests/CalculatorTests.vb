@@ -124,7 +124,7 @@ Public Class CalculatorTests
                 {form.ToolStripDropDownButton10, form.btnHorsepower},
                 {form.ApproximateHorsepowerFromHeadFlowToolStripMenuItem, form.btnHeadFlow}, {form.ApproximateHorsepowerFromCylinderHeadFlowToolStripMenuItem, form.btnHeadFlow},
                 {form.RPMCalculatorToolStripMenuItem, form.btnRPM}, {form.RPMCalculatorToolStripMenuItem1, form.btnRPM},
-                {form.HoToolStripMenuItem, form.btnET}, {form.EstimatedETAndMPHFromEngineHorsepowerToolStripMenuItem, form.btnET},
+                {form.ETFromHorsepowerToolStripMenuItem, form.btnET}, {form.EstimatedETAndMPHFromEngineHorsepowerToolStripMenuItem, form.btnET},
                 {form.ToolStripDropDownButton11, form.btnET},
                 {form.ApproximateHorsepowerFromTrapSpeedToolStripMenuItem, form.btnPowerfromMPH}, {form.ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1, form.btnPowerfromMPH},
                 {form.ApproximateHorsepowerFromTrapSpeedToolStripMenuItem2, form.btnPowerfromMPH}, {form.ApproximateHorsepowerFromTrapSpeedToolStripMenuItem3, form.btnPowerfromMPH},
@@ -205,7 +205,7 @@ Public Class CalculatorTests
     Public Sub LegendAndBrochureOpenTheirWindows()
         Using form As New frmCalculator()
             form.Show()
-            form.btnCalibration.PerformClick()
+            form.btnLegend.PerformClick()
             Assert.True(Application.OpenForms.OfType(Of frmLegend)().Single().Visible)
             Application.OpenForms.OfType(Of frmLegend)().Single().Close()
             For Each opens As Action In {Sub() form.btnMoreInformation.PerformClick(), Sub() ClickInput(form.PictureBox1)}
@@ -233,9 +233,9 @@ Public Class CalculatorTests
             Assert.False(form.Panel4.Visible)
             Assert.Equal({"13.69 @ 93.38", eighth}, {form.txtOutput2.Text, form.txtOutput3.Text})
             ' "Calibration" reopens the panel with the stored factors, not the last unsaved move.
-            form.btnExit.PerformClick()
+            form.btnCalibration.PerformClick()
             form.TrackBar1.Value = 90
-            form.btnExit.PerformClick()
+            form.btnCalibration.PerformClick()
             Assert.Equal({110, 120}, {form.TrackBar1.Value, form.TrackBar2.Value})
         End Using
     End Sub
@@ -266,9 +266,9 @@ Public Class CalculatorTests
             Calculate(form, "btnDisplacement", "4.03")
             Calculate(form, "btnHorsepower", "300")
             form.SaveFileDialog1.FileName = file
-            Answer(form.btnHelp, "Cancel")
+            Answer(form.btnSave, "Cancel")
             Assert.False(IO.File.Exists(file))
-            Answer(form.btnHelp, "Save")
+            Answer(form.btnSave, "Save")
             Calculate(form, "btnHorsepower", "200")
             Calculate(form, "btnDisplacement", "3.5")
             form.OpenFileDialog1.FileName = file

@@ -586,10 +586,7 @@ Partial Public Class frmCalculator
     Private Sub HorsepowerFromTorqueAndRPMToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HorsepowerFromTorqueAndRPMToolStripMenuItem.Click, HorsepowerFromEngineTorqueAndRToolStripMenuItem.Click, ToolStripDropDownButton10.Click
         btnHorsepower.PerformClick()
     End Sub
-    ''' <summary>
-    ''' HoToolStripMenuItem opens the ET and MPH estimate.
-    ''' </summary>
-    Private Sub HoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HoToolStripMenuItem.Click, EstimatedETAndMPHFromEngineHorsepowerToolStripMenuItem.Click, ToolStripDropDownButton11.Click
+    Private Sub ETFromHorsepowerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ETFromHorsepowerToolStripMenuItem.Click, EstimatedETAndMPHFromEngineHorsepowerToolStripMenuItem.Click, ToolStripDropDownButton11.Click
         btnET.PerformClick()
     End Sub
     Private Sub ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1.Click, ApproximateHorsepowerFromTrapSpeedToolStripMenuItem3.Click
@@ -617,7 +614,7 @@ Partial Public Class frmCalculator
     End Sub
     Private Sub Numeric1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric1.Click
         ' Numeric1.Tag is set to 1 on every click, and nothing here clears it.
-        InputBox = 1
+        SelectedInput = 1
         Numeric1.Tag = 1
         txtFloating.Visible = False
     End Sub
@@ -627,7 +624,7 @@ Partial Public Class frmCalculator
     ''' MouseClick handlers.
     ''' </summary>
     Private Sub Numeric1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric1.MouseClick
-        ' Tag holds the input number as the String "1", while Numeric1.Tag and InputBox hold
+        ' Tag holds the input number as the String "1", while Numeric1.Tag and SelectedInput hold
         ' Integers. Compare it as text or convert it first.
         txtFloating.Tag = "1"
         txtFloating.Text = Numeric1.Value.ToString(Globalization.CultureInfo.InvariantCulture)
@@ -640,27 +637,27 @@ Partial Public Class frmCalculator
         txtFloating.Left = Numeric1.Left + 2 : txtFloating.Top = Numeric1.Top + 44 + Val(TableLayoutPanel1.Top) - 28
     End Sub
     Private Sub Numeric2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric2.Click
-        InputBox = 2
+        SelectedInput = 2
         Numeric2.Tag = 1
         txtFloating.Visible = False
     End Sub
     Private Sub Numeric3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric3.Click
-        InputBox = 3
+        SelectedInput = 3
         Numeric3.Tag = 1
         txtFloating.Visible = False
     End Sub
     Private Sub Numeric4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric4.Click
-        InputBox = 4
+        SelectedInput = 4
         Numeric4.Tag = 1
         txtFloating.Visible = False
     End Sub
     Private Sub Numeric5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric5.Click
-        InputBox = 5
+        SelectedInput = 5
         Numeric5.Tag = 1
         txtFloating.Visible = False
     End Sub
     Private Sub Numeric6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric6.Click
-        InputBox = 6
+        SelectedInput = 6
         Numeric6.Tag = 1
         txtFloating.Visible = False
     End Sub

@@ -36,10 +36,10 @@ Partial Class frmCalculator
     Friend WithEvents btnPistonSpeed As System.Windows.Forms.Button
     Friend WithEvents btnCompressionHeight As System.Windows.Forms.Button
     Friend WithEvents btnDisplacement As System.Windows.Forms.Button
+    Friend WithEvents btnLegend As System.Windows.Forms.Button
     Friend WithEvents btnCalibration As System.Windows.Forms.Button
-    Friend WithEvents btnExit As System.Windows.Forms.Button
     Friend WithEvents btnLoad As System.Windows.Forms.Button
-    Friend WithEvents btnHelp As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
     Friend WithEvents btnCE As System.Windows.Forms.Button
     Friend WithEvents btnC As System.Windows.Forms.Button
     Friend WithEvents btnCalculate As System.Windows.Forms.Button

@@ -59,7 +59,7 @@ Partial Public Class frmCalculator
         End If
     End Sub
 
-    Private Sub btnCalibration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalibration.Click
+    Private Sub btnLegend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLegend.Click
         frmLegend.Show()
     End Sub
 
@@ -75,7 +75,7 @@ Partial Public Class frmCalculator
     ''' "Calibration" and "Go" open the calibration panel alone, with the stored factors and the ET
     ''' calculator's horsepower and weight.
     ''' </summary>
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, btnStartCalibration.Click
+    Private Sub btnCalibration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalibration.Click, btnStartCalibration.Click
         ClearDisplay()
         TrackBar1.Value = My.Settings.ETFactor
         TrackBar2.Value = My.Settings.MPHFactor
@@ -104,7 +104,7 @@ Partial Public Class frmCalculator
     ''' <summary>
     ''' "Save" writes the InitialValue table as plain text, one value a line, row by row.
     ''' </summary>
-    Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
             Dim Lines As New List(Of String)
             For Each Value As Double In InitialValue

@@ -22,10 +22,10 @@ Partial Class frmCalculator
         Me.btnPistonSpeed = New System.Windows.Forms.Button()
         Me.btnCompressionHeight = New System.Windows.Forms.Button()
         Me.btnDisplacement = New System.Windows.Forms.Button()
+        Me.btnLegend = New System.Windows.Forms.Button()
         Me.btnCalibration = New System.Windows.Forms.Button()
-        Me.btnExit = New System.Windows.Forms.Button()
         Me.btnLoad = New System.Windows.Forms.Button()
-        Me.btnHelp = New System.Windows.Forms.Button()
+        Me.btnSave = New System.Windows.Forms.Button()
         Me.btnCE = New System.Windows.Forms.Button()
         Me.btnC = New System.Windows.Forms.Button()
         Me.btnCalculate = New System.Windows.Forms.Button()
@@ -141,7 +141,7 @@ Partial Class frmCalculator
         Me.ApproximateHorsepowerFromTrapSpeedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HorsepowerFromTorqueAndRPMToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButton5 = New System.Windows.Forms.ToolStripDropDownButton()
-        Me.HoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ETFromHorsepowerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButton6 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStrip1.SuspendLayout()
@@ -408,6 +408,22 @@ Partial Class frmCalculator
         Me.btnDisplacement.Text = "Displacement"
         Me.btnDisplacement.UseVisualStyleBackColor = True
         '
+        'btnLegend
+        '
+        Me.btnLegend.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.btnLegend.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnLegend.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Silver
+        Me.btnLegend.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.btnLegend.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnLegend.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnLegend.Location = New System.Drawing.Point(501, 259)
+        Me.btnLegend.Margin = New System.Windows.Forms.Padding(1)
+        Me.btnLegend.Name = "btnLegend"
+        Me.btnLegend.Size = New System.Drawing.Size(79, 32)
+        Me.btnLegend.TabIndex = 77
+        Me.btnLegend.Text = "Legend"
+        Me.btnLegend.UseVisualStyleBackColor = True
+        '
         'btnCalibration
         '
         Me.btnCalibration.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
@@ -416,29 +432,13 @@ Partial Class frmCalculator
         Me.btnCalibration.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
         Me.btnCalibration.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnCalibration.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.btnCalibration.Location = New System.Drawing.Point(501, 259)
+        Me.btnCalibration.Location = New System.Drawing.Point(501, 293)
         Me.btnCalibration.Margin = New System.Windows.Forms.Padding(1)
         Me.btnCalibration.Name = "btnCalibration"
         Me.btnCalibration.Size = New System.Drawing.Size(79, 32)
-        Me.btnCalibration.TabIndex = 77
-        Me.btnCalibration.Text = "Legend"
+        Me.btnCalibration.TabIndex = 81
+        Me.btnCalibration.Text = "Calibration"
         Me.btnCalibration.UseVisualStyleBackColor = True
-        '
-        'btnExit
-        '
-        Me.btnExit.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.btnExit.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.btnExit.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Silver
-        Me.btnExit.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnExit.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.btnExit.Location = New System.Drawing.Point(501, 293)
-        Me.btnExit.Margin = New System.Windows.Forms.Padding(1)
-        Me.btnExit.Name = "btnExit"
-        Me.btnExit.Size = New System.Drawing.Size(79, 32)
-        Me.btnExit.TabIndex = 81
-        Me.btnExit.Text = "Calibration"
-        Me.btnExit.UseVisualStyleBackColor = True
         '
         'btnLoad
         '
@@ -456,21 +456,21 @@ Partial Class frmCalculator
         Me.btnLoad.Text = "Load"
         Me.btnLoad.UseVisualStyleBackColor = True
         '
-        'btnHelp
+        'btnSave
         '
-        Me.btnHelp.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
-        Me.btnHelp.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.btnHelp.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Silver
-        Me.btnHelp.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
-        Me.btnHelp.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnHelp.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.btnHelp.Location = New System.Drawing.Point(501, 191)
-        Me.btnHelp.Margin = New System.Windows.Forms.Padding(1)
-        Me.btnHelp.Name = "btnHelp"
-        Me.btnHelp.Size = New System.Drawing.Size(79, 32)
-        Me.btnHelp.TabIndex = 69
-        Me.btnHelp.Text = "Save"
-        Me.btnHelp.UseVisualStyleBackColor = True
+        Me.btnSave.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.btnSave.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnSave.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Silver
+        Me.btnSave.FlatAppearance.MouseOverBackColor = System.Drawing.Color.White
+        Me.btnSave.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSave.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.btnSave.Location = New System.Drawing.Point(501, 191)
+        Me.btnSave.Margin = New System.Windows.Forms.Padding(1)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(79, 32)
+        Me.btnSave.TabIndex = 69
+        Me.btnSave.Text = "Save"
+        Me.btnSave.UseVisualStyleBackColor = True
         '
         'btnCE
         '
@@ -1738,18 +1738,18 @@ Partial Class frmCalculator
         'ToolStripDropDownButton5
         '
         Me.ToolStripDropDownButton5.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDropDownButton5.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HoToolStripMenuItem, Me.ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1})
+        Me.ToolStripDropDownButton5.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ETFromHorsepowerToolStripMenuItem, Me.ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1})
         Me.ToolStripDropDownButton5.Image = CType(resources.GetObject("ToolStripDropDownButton5.Image"), System.Drawing.Image)
         Me.ToolStripDropDownButton5.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripDropDownButton5.Name = "ToolStripDropDownButton5"
         Me.ToolStripDropDownButton5.Size = New System.Drawing.Size(81, 22)
         Me.ToolStripDropDownButton5.Text = "Performance"
         '
-        'HoToolStripMenuItem
+        'ETFromHorsepowerToolStripMenuItem
         '
-        Me.HoToolStripMenuItem.Name = "HoToolStripMenuItem"
-        Me.HoToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
-        Me.HoToolStripMenuItem.Text = "ET from Horsepower"
+        Me.ETFromHorsepowerToolStripMenuItem.Name = "ETFromHorsepowerToolStripMenuItem"
+        Me.ETFromHorsepowerToolStripMenuItem.Size = New System.Drawing.Size(290, 22)
+        Me.ETFromHorsepowerToolStripMenuItem.Text = "ET from Horsepower"
         '
         'ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1
         '
@@ -1795,10 +1795,10 @@ Partial Class frmCalculator
         Me.Controls.Add(Me.btnPistonSpeed)
         Me.Controls.Add(Me.btnCompressionHeight)
         Me.Controls.Add(Me.btnDisplacement)
+        Me.Controls.Add(Me.btnLegend)
         Me.Controls.Add(Me.btnCalibration)
-        Me.Controls.Add(Me.btnExit)
         Me.Controls.Add(Me.btnLoad)
-        Me.Controls.Add(Me.btnHelp)
+        Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.btnCE)
         Me.Controls.Add(Me.btnC)
         Me.Controls.Add(Me.btnCalculate)

@@ -60,7 +60,7 @@ Partial Public Class frmCalculator
     Friend WithEvents RPMCalculatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ApproximateHorsepowerFromHeadFlowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ApproximateHorsepowerFromTrapSpeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ETFromHorsepowerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ApproximateHorsepowerFromTrapSpeedToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents AxCar1 As AxCARLib.AxCar
@@ -126,12 +126,9 @@ Partial Public Class frmCalculator
     ''' </summary>
     Dim InitialValue(15, 6) As Double
     ''' <summary>
-    ''' Inside this class the name InputBox means this Integer field, so it hides the Visual Basic
-    ''' InputBox function. Any call that should open the prompt dialog has to name it in full as
-    ''' Microsoft.VisualBasic.Interaction.InputBox. An unqualified call here would read the field
-    ''' instead.
+    ''' The number of the input that was clicked last, 1 to 6.
     ''' </summary>
-    Dim InputBox As Integer
+    Dim SelectedInput As Integer
     ''' <summary>
     ''' This initializer runs on every construction, before InitializeComponent. Changing it here
     ''' changes the value for every new form.
