@@ -632,9 +632,8 @@ Partial Public Class frmCalculator
         txtFloating.Focus()
         ' Top works out to Numeric1.Top + TableLayoutPanel1.Top + 16. With the panel at Top 43 and
         ' Numeric1.Top at 3, that is 3 + 44 + 43 - 28 = 62. The panel's Top differs between
-        ' calculators, so the position is recomputed on every click. Val turns the Integer into a
-        ' Double, which is narrowed back to Integer when assigned.
-        txtFloating.Left = Numeric1.Left + 2 : txtFloating.Top = Numeric1.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+        ' calculators, so the position is recomputed on every click.
+        txtFloating.Left = Numeric1.Left + 2 : txtFloating.Top = Numeric1.Top + 44 + TableLayoutPanel1.Top - 28
     End Sub
     Private Sub Numeric2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Numeric2.Click
         SelectedInput = 2
@@ -678,7 +677,7 @@ Partial Public Class frmCalculator
         txtFloating.Text = Numeric2.Value.ToString(Globalization.CultureInfo.InvariantCulture)
         txtFloating.Visible = True
         txtFloating.Focus()
-        txtFloating.Left = Numeric2.Left + 2 : txtFloating.Top = Numeric2.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+        txtFloating.Left = Numeric2.Left + 2 : txtFloating.Top = Numeric2.Top + 44 + TableLayoutPanel1.Top - 28
     End Sub
     Private Sub btn3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn3.Click
         txtFloating.Focus()

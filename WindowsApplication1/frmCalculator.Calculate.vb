@@ -9,69 +9,68 @@ Partial Public Class frmCalculator
         ' Each branch runs only when its listed inputs are positive. Otherwise no branch runs.
         If CalcSelect = 1 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then  'cubic inch
 
-            Dim CubeInch, CubeFeet
+            Dim Displacement, BoreStrokeRatio
 
             ' A bore of 4, stroke of 3.48 and 8 cylinders give 349.8, a ratio of 1.14 and 43.7 per
             ' cylinder.
-            CubeInch = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4 * Val(Numeric2.Value) * Val(Numeric3.Value)
+            Displacement = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4 * Val(Numeric2.Value) * Val(Numeric3.Value)
 
             ' Int rounds down, so results are truncated, not rounded, to the shown places.
-            txtOutput1.Text = (Int(CubeInch * 10)) / 10
+            txtOutput1.Text = (Int(Displacement * 10)) / 10
 
-            CubeFeet = Val(Numeric1.Value) / Val(Numeric2.Value)
+            BoreStrokeRatio = Val(Numeric1.Value) / Val(Numeric2.Value)
 
-            txtOutput2.Text = Int(CubeFeet * 100) / 100
+            txtOutput2.Text = Int(BoreStrokeRatio * 100) / 100
 
-            txtOutput3.Text = Int(((CubeInch / Val(Numeric3.Value)) * 10)) / 10
+            txtOutput3.Text = Int(((Displacement / Val(Numeric3.Value)) * 10)) / 10
 
         ElseIf CalcSelect = 2 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 And Val(Numeric4.Value) > 0 Then
 
-            Dim BoreCI, WaterCI, PistonCI, ConversionFactor, Numerator, CalculateEO
+            Dim BoreArea, SweptCI, GasketCI, ChamberCI, CompressionRatio, DomeCI, BoreStroke, EightCylinderCI
 
-            BoreCI = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4
+            BoreArea = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4
 
-            WaterCI = BoreCI * Val(Numeric2.Value)
+            SweptCI = BoreArea * Val(Numeric2.Value)
 
-            PistonCI = Val(Numeric4.Value) * Val(Numeric4.Value) * 3.14159 * Val(Numeric5.Value) / 4
+            GasketCI = Val(Numeric4.Value) * Val(Numeric4.Value) * 3.14159 * Val(Numeric5.Value) / 4
 
             ' There are 16.387064 cubic centimetres per cubic inch, which puts these inputs in the
-            ' same unit as BoreCI.
-            ConversionFactor = Val(Numeric3.Value) / 16.387064
+            ' same unit as SweptCI.
+            ChamberCI = Val(Numeric3.Value) / 16.387064
 
-            CalculateEO = Val(Numeric6.Value) / 16.387064
+            DomeCI = Val(Numeric6.Value) / 16.387064
 
-            Numerator = (WaterCI + PistonCI + ConversionFactor - CalculateEO) / (PistonCI + ConversionFactor - CalculateEO)
+            CompressionRatio = (SweptCI + GasketCI + ChamberCI - DomeCI) / (GasketCI + ChamberCI - DomeCI)
 
-            txtOutput1.Text = Int((Numerator * 100)) / 100
+            txtOutput1.Text = Int((CompressionRatio * 100)) / 100
 
-            ' ConversionFactor and Numerator are reused here once the first result is shown.
-            ConversionFactor = Val(Numeric1.Value) / Val(Numeric2.Value)
+            BoreStroke = Val(Numeric1.Value) / Val(Numeric2.Value)
 
-            txtOutput2.Text = Int((ConversionFactor * 100)) / 100
+            txtOutput2.Text = Int((BoreStroke * 100)) / 100
 
-            Numerator = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4 * Val(Numeric2.Value)
+            EightCylinderCI = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4 * Val(Numeric2.Value)
 
             ' Multiplying by 80 and dividing by 10 gives eight times the one-cylinder volume,
             ' truncated to 0.1.
-            txtOutput3.Text = Int((Numerator * 80)) / 10
+            txtOutput3.Text = Int((EightCylinderCI * 80)) / 10
 
-        ElseIf CalcSelect = 3 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then 'Deadweight
+        ElseIf CalcSelect = 3 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then
 
-            Dim WheelRadius
+            Dim CompressionHeight
 
             ' Only the inputs are checked, so the result can be negative. Int then rounds it
             ' further from zero, so -1.234 shows -1.24.
-            WheelRadius = Val(Numeric3.Value) - (Val(Numeric1.Value) / 2) - Val(Numeric2.Value)
+            CompressionHeight = Val(Numeric3.Value) - (Val(Numeric1.Value) / 2) - Val(Numeric2.Value)
 
-            txtOutput1.Text = Int(WheelRadius * 100) / 100
+            txtOutput1.Text = Int(CompressionHeight * 100) / 100
 
-        ElseIf CalcSelect = 4 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then 'Turns per Mile
+        ElseIf CalcSelect = 4 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then
 
-            Dim TurnsPerMile
+            Dim GearRatio
 
-            TurnsPerMile = Val(Numeric1.Value) * Val(Numeric3.Value) / (Val(Numeric2.Value) * 336)
+            GearRatio = Val(Numeric1.Value) * Val(Numeric3.Value) / (Val(Numeric2.Value) * 336)
 
-            txtOutput1.Text = Int(TurnsPerMile * 100) / 100
+            txtOutput1.Text = Int(GearRatio * 100) / 100
 
             txtOutput2.Text = Int((Val(Numeric1.Value) * 10) / (60 * CDbl(txtOutput1.Text))) / 10
 
@@ -88,11 +87,11 @@ Partial Public Class frmCalculator
 
             ' 1,000 rpm @ 80.6 MPH ET 8.89
 
-            Dim TurnsPerMile
+            Dim MPH
 
-            TurnsPerMile = Val(Numeric1.Value) * Val(Numeric3.Value) / (Val(Numeric2.Value) * 336)
+            MPH = Val(Numeric1.Value) * Val(Numeric3.Value) / (Val(Numeric2.Value) * 336)
 
-            txtOutput1.Text = Int(TurnsPerMile * 100) / 100
+            txtOutput1.Text = Int(MPH * 100) / 100
 
             txtOutput2.Text = Int((Val(Numeric1.Value) * 10) / (60 * Val(Numeric2.Value))) / 10
 
@@ -102,17 +101,17 @@ Partial Public Class frmCalculator
 
             AxCar1.Value = Numeric1.Value / 1000
 
-            AxCar2.Value = TurnsPerMile
+            AxCar2.Value = MPH
 
         ElseIf CalcSelect = 6 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
 
-            Dim InchPounds
+            Dim FeetPerMinute
 
-            InchPounds = Val(Numeric1.Value) * Val(Numeric2.Value) / 6
+            FeetPerMinute = Val(Numeric1.Value) * Val(Numeric2.Value) / 6
 
-            txtOutput2.Text = Int((InchPounds))
+            txtOutput2.Text = Int((FeetPerMinute))
 
-            txtOutput3.Text = Int(InchPounds / 6) / 10
+            txtOutput3.Text = Int(FeetPerMinute / 6) / 10
 
         ElseIf CalcSelect = 7 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
 
@@ -125,23 +124,23 @@ Partial Public Class frmCalculator
 
         ElseIf CalcSelect = 8 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
 
-            Dim Torque
-            Torque = 0.2575 * Val(Numeric1.Value) * Val(Numeric2.Value)
+            Dim Horsepower
+            Horsepower = 0.2575 * Val(Numeric1.Value) * Val(Numeric2.Value)
 
-            txtOutput3.Text = Int(Torque * 10) / 10
+            txtOutput3.Text = Int(Horsepower * 10) / 10
 
         ElseIf CalcSelect = 9 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
 
-            Dim RPM_HP
-            RPM_HP = (Val(Numeric1.Value) * 5252) / Val(Numeric2.Value)
+            Dim RPM
+            RPM = (Val(Numeric1.Value) * 5252) / Val(Numeric2.Value)
 
-            txtOutput3.Text = Int(RPM_HP)
+            txtOutput3.Text = Int(RPM)
             ' For example, 400 hp at 400 lb-ft gives 5252 rpm, which the gauge shows as 5.252.
-            AxCar1.Value = RPM_HP / 1000
+            AxCar1.Value = RPM / 1000
 
         ElseIf CalcSelect = 10 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
 
-            EstimateET(Val(Numeric1.Value), Val(Numeric2.Value), Val(My.Settings.ETFactor), Val(My.Settings.MPHFactor), txtOutput2, txtOutput3)
+            EstimateET(Val(Numeric1.Value), Val(Numeric2.Value), My.Settings.ETFactor, My.Settings.MPHFactor, txtOutput2, txtOutput3)
 
         ElseIf CalcSelect = 11 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 Then
 
@@ -149,14 +148,14 @@ Partial Public Class frmCalculator
 
             If opt14.Checked Then
 
-                SpeedFactor = Val(Numeric1.Value) - 25 + (Val(My.Settings.MPHFactor) / 4)
+                SpeedFactor = Val(Numeric1.Value) - 25 + (My.Settings.MPHFactor / 4)
 
 
                 CalcB = 1347.5 / SpeedFactor
 
                 ' This reverses calculation 10's ET offset, so the same ETFactor and MPHFactor
                 ' settings give consistent round trips.
-                CalcA = CalcB - (Val(My.Settings.ETFactor) / 20) + 5
+                CalcA = CalcB - (My.Settings.ETFactor / 20) + 5
 
                 ' 229.783203125 is 6.125 cubed, so this undoes the cube root and 6.125 factor used
                 ' for ET in calculation 10.
@@ -169,9 +168,9 @@ Partial Public Class frmCalculator
                 ' Dividing by 0.8 undoes the Pro-Street mph scaling of calculation 10 before the
                 ' street formula is reversed.
                 CalcC = SpeedFactor / 0.8
-                CalcC = CalcC - 25 + (Val(My.Settings.MPHFactor) / 4)
+                CalcC = CalcC - 25 + (My.Settings.MPHFactor / 4)
                 CalcB = 1347.5 / CalcC
-                CalcA = CalcB - (Val(My.Settings.ETFactor) / 20) + 5
+                CalcA = CalcB - (My.Settings.ETFactor / 20) + 5
                 HP = (Val(Numeric2.Value) * 229.783203125) / (CalcA ^ 3)
 
             End If
@@ -182,111 +181,99 @@ Partial Public Class frmCalculator
 
         ElseIf CalcSelect = 12 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then
 
-            Dim InternalGearing
+            Dim CFM
 
-            InternalGearing = Val(Numeric1.Value) * Val(Numeric2.Value) * Val(Numeric3.Value) / 345600
-            txtOutput1.Text = Int(InternalGearing)
+            CFM = Val(Numeric1.Value) * Val(Numeric2.Value) * Val(Numeric3.Value) / 345600
+            txtOutput1.Text = Int(CFM)
 
         ElseIf CalcSelect = 13 And (Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0) Then
 
-            Dim TirePercent, TireFactor, DiameterPercent
+            Dim BSFC, PoundsPerHour, CCPerMinute
 
 
             If optNA.Checked = True Then
-                TirePercent = 0.5
+                BSFC = 0.5
             ElseIf optTurbo.Checked = True Then
-                TirePercent = 0.6
+                BSFC = 0.6
             Else
                 ' Any state other than optNA or optTurbo checked falls through to 0.625.
-                TirePercent = 0.625
+                BSFC = 0.625
             End If
 
 
-            TireFactor = Val(Numeric1.Value) * Val(TirePercent) / (Val(Numeric2.Value) * 0.8)
+            PoundsPerHour = Val(Numeric1.Value) * BSFC / (Val(Numeric2.Value) * 0.8)
 
-            DiameterPercent = Val(TireFactor) * 10.5
+            CCPerMinute = PoundsPerHour * 10.5
 
-            txtOutput3.Text = Int(TireFactor * 100) / 100
+            txtOutput3.Text = Int(PoundsPerHour * 100) / 100
 
-            txtOutput2.Text = Int(DiameterPercent)
+            txtOutput2.Text = Int(CCPerMinute)
 
 
         ElseIf CalcSelect = 14 And (Val(Numeric1.Value) > 0 And Val(Numeric3.Value) > 0) Then
 
 
-            Dim ActualMPH, YearlyInterest, YearsBorrowed, MonthlyInterest As Object, TotalPay, CalcD
+            Dim LoanAmount, YearlyRate, Months, PaymentsPerYear As Object, MonthlyFactor, Period
 
             Dim MonthlyPayment As Object
 
-            Dim TotalInterest, TempBalance, TempInterest, PrincipleCheck, Payment
+            Dim TotalPaid, InterestPaid, Payment
 
 
-            ActualMPH = Val(Numeric1.Value)
+            LoanAmount = Val(Numeric1.Value)
 
-            YearlyInterest = Val(Numeric2.Value) / 100
+            YearlyRate = Val(Numeric2.Value) / 100
 
-            YearsBorrowed = Val(Numeric3.Value)
-
-            PrincipleCheck = YearlyInterest
+            Months = Val(Numeric3.Value)
 
             ' A zero rate would make both the numerator and denominator of the payment formula
             ' zero. The tiny rate gives a payment close to the principal divided by the period
             ' count.
-            If YearlyInterest = 0 Then YearlyInterest = 0.000001
+            If YearlyRate = 0 Then YearlyRate = 0.000001
 
-            MonthlyInterest = 12
+            PaymentsPerYear = 12
 
-            ' With MonthlyInterest at 12 the exponent is 1, so CalcD is 1 plus the yearly rate
+            ' With PaymentsPerYear at 12 the exponent is 1, so MonthlyFactor is 1 plus the yearly rate
             ' over 12, for example 1.005 at 6%.
-            CalcD = (1 + (YearlyInterest / MonthlyInterest)) ^ (MonthlyInterest / 12)
+            MonthlyFactor = (1 + (YearlyRate / PaymentsPerYear)) ^ (PaymentsPerYear / 12)
 
-            MonthlyPayment = Round((ActualMPH * (CalcD ^ YearsBorrowed) * (CalcD - 1)) / ((CalcD ^ YearsBorrowed) - 1), 2)
+            MonthlyPayment = Round((LoanAmount * (MonthlyFactor ^ Months) * (MonthlyFactor - 1)) / ((MonthlyFactor ^ Months) - 1), 2)
 
 
-            TotalPay = (MonthlyPayment * YearsBorrowed) - ActualMPH
+            TotalPaid = 0 : InterestPaid = 0
 
-            TotalInterest = (MonthlyPayment) * (YearsBorrowed)
+            For Period = 1 To Months
 
-            TotalInterest = 0 : TempInterest = 0
+                Payment = MonthlyPayment - InterestPaid
 
-            TempBalance = ActualMPH
-
-            ' YearlyInterest is reused as the loop counter, so the rate it held is no longer
-            ' available from here on.
-            For YearlyInterest = 1 To YearsBorrowed
-
-                Payment = MonthlyPayment - TempInterest
-
-                TempBalance = TempBalance - Payment
-
-                ' TempInterest cancels out, so each pass adds exactly MonthlyPayment. After n
-                ' passes TotalInterest is the total paid and TempInterest is that total minus the
+                ' InterestPaid cancels out, so each pass adds exactly MonthlyPayment. After n
+                ' passes TotalPaid is n monthly payments and InterestPaid is that total minus the
                 ' principal. For example, 12000 at 6% over 12 gives 1032.80, 393.60 and 12393.60.
-                TotalInterest = TotalInterest + TempInterest + Payment
+                TotalPaid = TotalPaid + InterestPaid + Payment
 
-                TempInterest = TotalInterest - ActualMPH
+                InterestPaid = TotalPaid - LoanAmount
 
 
-            Next YearlyInterest
+            Next Period
 
             txtOutput1.Text = Round(MonthlyPayment, 2)
 
 
-            txtOutput2.Text = Round(TempInterest, 2)
+            txtOutput2.Text = Round(InterestPaid, 2)
 
-            txtOutput3.Text = Round(TotalInterest, 2)
+            txtOutput3.Text = Round(TotalPaid, 2)
 
         ElseIf CalcSelect = 15 Then
 
-            Dim MM, CI, CC
+            Dim MM, CI, Liters
 
             ' This calculation has no positivity check, so zero inputs give zeros.
             MM = Val(Numeric1.Value) * 25.4
 
             txtOutput3.Text = Int(MM * 10) / 10
 
-            CC = Val(Numeric2.Value) * 0.0163871
-            txtOutput2.Text = (Int(CC * 10)) / 10
+            Liters = Val(Numeric2.Value) * 0.0163871
+            txtOutput2.Text = (Int(Liters * 10)) / 10
 
             CI = Val(Numeric3.Value) / 0.0163871
             ' 0.0163871 is 16.387064 / 1000. Truncation loses accuracy on a round trip: 350 gives
@@ -397,7 +384,7 @@ Partial Public Class frmCalculator
         txtFloating.Left = Numeric3.Left + 2
         ' Numeric3.Top is relative to the table panel, so the panel's Top is added, plus a net 16
         ' pixels. For example, Top 30 in a panel at 100 puts the box at 146.
-        txtFloating.Top = Numeric3.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+        txtFloating.Top = Numeric3.Top + 44 + TableLayoutPanel1.Top - 28
     End Sub
     Private Sub Numeric4_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric4.MouseClick
         txtFloating.Tag = "4"
@@ -405,7 +392,7 @@ Partial Public Class frmCalculator
         txtFloating.Visible = True
         txtFloating.Focus()
         txtFloating.Left = Numeric4.Left + 2
-        txtFloating.Top = Numeric4.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+        txtFloating.Top = Numeric4.Top + 44 + TableLayoutPanel1.Top - 28
     End Sub
     Private Sub Numeric5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric5.MouseClick
         txtFloating.Tag = "5"
@@ -413,7 +400,7 @@ Partial Public Class frmCalculator
         txtFloating.Visible = True
         txtFloating.Focus()
         txtFloating.Left = Numeric5.Left + 2
-        txtFloating.Top = Numeric5.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+        txtFloating.Top = Numeric5.Top + 44 + TableLayoutPanel1.Top - 28
     End Sub
     Private Sub Numeric6_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Numeric6.MouseClick
         txtFloating.Tag = "6"
@@ -421,6 +408,6 @@ Partial Public Class frmCalculator
         txtFloating.Visible = True
         txtFloating.Focus()
         txtFloating.Left = Numeric6.Left + 2
-        txtFloating.Top = Numeric6.Top + 44 + Val(TableLayoutPanel1.Top) - 28
+        txtFloating.Top = Numeric6.Top + 44 + TableLayoutPanel1.Top - 28
     End Sub
 End Class
