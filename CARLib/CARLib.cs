@@ -45,54 +45,54 @@ namespace CARLib
 		/// KeyCode is passed by reference so a handler can change or zero it and the control sees
 		/// the new value when the call returns.
 		/// </summary>
-		public void KeyDown(ref short a, short b)
+		public void KeyDown(ref short KeyCode, short Shift)
 		{
 			if (this.m_KeyDownDelegate != null)
 			{
-				this.m_KeyDownDelegate(ref a, b);
+				this.m_KeyDownDelegate(ref KeyCode, Shift);
 			}
 		}
 		/// <summary>
 		/// KeyAscii is by reference for the same reason: a handler's change is handed back to the
 		/// control.
 		/// </summary>
-		public void KeyPress(ref short a)
+		public void KeyPress(ref short KeyAscii)
 		{
 			if (this.m_KeyPressDelegate != null)
 			{
-				this.m_KeyPressDelegate(ref a);
+				this.m_KeyPressDelegate(ref KeyAscii);
 			}
 		}
-		public void KeyUp(ref short a, short b)
+		public void KeyUp(ref short KeyCode, short Shift)
 		{
 			if (this.m_KeyUpDelegate != null)
 			{
-				this.m_KeyUpDelegate(ref a, b);
+				this.m_KeyUpDelegate(ref KeyCode, Shift);
 			}
 		}
 		/// <summary>
 		/// Button and Shift arrive as short; x and y are pixel positions, per the OLE_XPOS_PIXELS
 		/// and OLE_YPOS_PIXELS aliases on the delegate.
 		/// </summary>
-		public void MouseDown(short a, short b, int c, int d)
+		public void MouseDown(short Button, short Shift, int x, int y)
 		{
 			if (this.m_MouseDownDelegate != null)
 			{
-				this.m_MouseDownDelegate(a, b, c, d);
+				this.m_MouseDownDelegate(Button, Shift, x, y);
 			}
 		}
-		public void MouseMove(short a, short b, int c, int d)
+		public void MouseMove(short Button, short Shift, int x, int y)
 		{
 			if (this.m_MouseMoveDelegate != null)
 			{
-				this.m_MouseMoveDelegate(a, b, c, d);
+				this.m_MouseMoveDelegate(Button, Shift, x, y);
 			}
 		}
-		public void MouseUp(short a, short b, int c, int d)
+		public void MouseUp(short Button, short Shift, int x, int y)
 		{
 			if (this.m_MouseUpDelegate != null)
 			{
-				this.m_MouseUpDelegate(a, b, c, d);
+				this.m_MouseUpDelegate(Button, Shift, x, y);
 			}
 		}
 		public void Change()
