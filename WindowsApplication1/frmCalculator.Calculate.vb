@@ -26,7 +26,7 @@ Partial Public Class frmCalculator
 
         ElseIf CalcSelect = 2 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 And Val(Numeric4.Value) > 0 Then
 
-            Dim BoreArea, SweptCI, GasketCI, ChamberCI, CompressionRatio, DomeCI, BoreStroke, EightCylinderCI
+            Dim BoreArea, SweptCI, GasketCI, ChamberCI, CompressionRatio, DomeCI, BoreStrokeRatio
 
             BoreArea = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4
 
@@ -44,15 +44,13 @@ Partial Public Class frmCalculator
 
             txtOutput1.Text = Int((CompressionRatio * 100)) / 100
 
-            BoreStroke = Val(Numeric1.Value) / Val(Numeric2.Value)
+            BoreStrokeRatio = Val(Numeric1.Value) / Val(Numeric2.Value)
 
-            txtOutput2.Text = Int((BoreStroke * 100)) / 100
-
-            EightCylinderCI = Val(Numeric1.Value) * Val(Numeric1.Value) * 3.14159 / 4 * Val(Numeric2.Value)
+            txtOutput2.Text = Int((BoreStrokeRatio * 100)) / 100
 
             ' Multiplying by 80 and dividing by 10 gives eight times the one-cylinder volume,
             ' truncated to 0.1.
-            txtOutput3.Text = Int((EightCylinderCI * 80)) / 10
+            txtOutput3.Text = Int((SweptCI * 80)) / 10
 
         ElseIf CalcSelect = 3 And Val(Numeric1.Value) > 0 And Val(Numeric2.Value) > 0 And Val(Numeric3.Value) > 0 Then
 
